@@ -3,17 +3,11 @@ Partial Public Class Form1
 
     'Wird vom Windows Form-Designer benötigt.
 
-    ''' <summary>
-    ''' This is the Win32 edit-control message that sets the tab stop positions, sent to
-    ''' Form2.TextBox1 in btnErstellen_Click.
-    ''' </summary>
-    Private Const EM_SETTABSTOPS As Integer = &HCB
-
     Private Sub cboZielMin_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboZielMin.SelectedIndexChanged
-        ' Both operands are strings, so this compares them in text order under the project's
-        ' Option Compare setting, not as numbers. It only runs when the unit is mmol/l. When the
-        ' lower target passes the upper one, the upper target is moved up to match.
-        If cboZielMin.Text > cboZielMax.Text And cboEinheit.Text = "mmol/l" Then
+        ' Val compares the two targets as numbers, as btnBerechnen_Click does. It only runs when
+        ' the unit is mmol/l. When the lower target passes the upper one, the upper target is
+        ' moved up to match.
+        If Val(cboZielMin.Text) > Val(cboZielMax.Text) And cboEinheit.Text = "mmol/l" Then
             cboZielMax.Text = cboZielMin.Text
         End If
     End Sub
@@ -21,8 +15,8 @@ Partial Public Class Form1
     Private Sub cboZielMax_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboZielMax.SelectedIndexChanged
 
         ' This mirrors the lower-target handler: if the upper target drops below the lower one,
-        ' the lower one is pulled down to match, and again only for mmol/l.
-        If cboZielMin.Text > cboZielMax.Text And cboEinheit.Text = "mmol/l" Then
+        ' the lower one is pulled down to match, again as numbers and only for mmol/l.
+        If Val(cboZielMin.Text) > Val(cboZielMax.Text) And cboEinheit.Text = "mmol/l" Then
             cboZielMin.Text = cboZielMax.Text
         End If
     End Sub
@@ -54,8 +48,11 @@ Partial Public Class Form1
         txt = txt & txtf15.Text & vbTab & txtm15.Text & vbTab & txta15.Text & vbTab & txts15.Text & vbNewLine
         txt = txt & txtf16.Text & vbTab & txtm16.Text & vbTab & txta16.Text & vbTab & txts16.Text & vbNewLine
         txt = txt & txtf17.Text & vbTab & txtm17.Text & vbTab & txta17.Text & vbTab & txts17.Text & vbNewLine
-        ' The box was just emptied, so after this line it holds exactly the text built here. Only
-        ' rows 3 to 17 go into it. Rows 18 to 20 are passed only to Form3.
+        txt = txt & txtf18.Text & vbTab & txtm18.Text & vbTab & txta18.Text & vbTab & txts18.Text & vbNewLine
+        txt = txt & txtf19.Text & vbTab & txtm19.Text & vbTab & txta19.Text & vbTab & txts19.Text & vbNewLine
+        txt = txt & txtf20.Text & vbTab & txtm20.Text & vbTab & txta20.Text & vbTab & txts20.Text & vbNewLine
+        ' The box was just emptied, so after this line it holds exactly the text built here, rows
+        ' 3 to 20 as in the grid and in Form3.
         Form2.TextBox1.Text &= txt 'Text in der Textbox hinzufügen.
 
         Form2.TextBox1.Select(0, 0)  'Cursor an den Anfang des Textes setzen
@@ -72,7 +69,7 @@ Partial Public Class Form1
         ' box rejects the input and InsulinBerechnung is not called. It is a Double field and
         ' starts at 0.
         Red = Red + 1
-        If cboZielMax.SelectedText < cboZielMin.SelectedText Then
+        If Val(cboZielMax.Text) < Val(cboZielMin.Text) Then
             MsgBox("Bitte stellen Sie sicher, dass der obere Zielwert höher als der untere Zielwert ist", MsgBoxStyle.Critical, "Bitte korrigieren!")
 
         Else
@@ -94,7 +91,7 @@ Partial Public Class Form1
         ' again before validation.
         Red = Red - 1
 
-        If cboZielMax.SelectedText < cboZielMin.SelectedText Then
+        If Val(cboZielMax.Text) < Val(cboZielMin.Text) Then
             MsgBox("Bitte stellen Sie sicher, dass der obere Zielwert höher als der untere Zielwert ist", MsgBoxStyle.Critical, "Bitte korrigieren!")
 
         Else
