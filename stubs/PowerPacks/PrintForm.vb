@@ -34,11 +34,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                 End Using
                 document.DocumentName = DocumentName
                 If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings
-                If PrintAction = PrintAction.PrintToFile Then
-                    document.PrinterSettings.PrintToFile = True
-                    document.PrinterSettings.PrintFileName = PrintFileName
-                End If
-                document.PrintController = New StandardPrintController()
                 AddHandler document.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
                         Dim scale As Single = Math.Min(1, Math.Min(e.MarginBounds.Width / image.Width, e.MarginBounds.Height / image.Height))

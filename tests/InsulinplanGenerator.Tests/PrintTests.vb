@@ -23,6 +23,10 @@ Public Class PrintTests
         Throw New TimeoutException("no PDF arrived in " & Folder)
     End Function
 
+    Private Shared Function PrintedText(print As Action) As String
+        Return Tool("pdftotext", "-layout " & PrintedPdf(print) & " -")
+    End Function
+
     Private Shared Function Tool(name As String, arguments As String) As String
         Dim info As New ProcessStartInfo(name, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}
         Using process = Diagnostics.Process.Start(info)
@@ -48,7 +52,7 @@ Public Class PrintTests
                 bot.Button1.PerformClick()
                 ' libgdiplus draws the tab far to the right, so the doses may run off the page;
                 ' every row's dates and the closing rule must be there.
-                Dim botPdf = Tool("pdftotext", "-layout " & PrintedPdf(Sub() bot.DruckenToolStripMenuItem.PerformClick()) & " -")
+                Dim botPdf = PrintedText(Sub() bot.DruckenToolStripMenuItem.PerformClick())
                 For Each line In bot.TextBox1.Lines.Skip(1)
                     Assert.Contains(Squeezed(line.Split(CChar(vbTab))(0)), Squeezed(botPdf))
                 Next
@@ -59,7 +63,7 @@ Public Class PrintTests
                 steroid.lstPrednisolon.SelectedItem = "Prednisolon"
                 steroid.txtKortMenge.Text = "10"
                 steroid.Button1.PerformClick()
-                Dim steroidPdf = Tool("pdftotext", "-layout " & PrintedPdf(Sub() steroid.DruckenToolStripMenuItem.PerformClick()) & " -")
+                Dim steroidPdf = PrintedText(Sub() steroid.DruckenToolStripMenuItem.PerformClick())
                 Assert.Contains(Squeezed(steroid.TextBox1.Text), Squeezed(steroidPdf))
 
                 main.Show()
