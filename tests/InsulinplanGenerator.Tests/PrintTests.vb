@@ -12,11 +12,11 @@ Public Class PrintTests
 
     ''' <summary>Prints, then waits a bounded time for the new PDF and returns its path.</summary>
     Private Shared Function PrintedPdf(print As Action) As String
-        Dim before = If(Directory.Exists(Folder), Directory.GetFiles(Folder, "*.pdf"), {})
+        Dim start = DateTime.UtcNow
         Assert.Null(Ui.CloseMessageBox(print))
         Dim deadline = DateTime.Now.AddSeconds(60)
         Do
-            Dim found = If(Directory.Exists(Folder), Directory.GetFiles(Folder, "*.pdf").Except(before).FirstOrDefault(), Nothing)
+            Dim found = If(Directory.Exists(Folder), Directory.GetFiles(Folder, "*.pdf").FirstOrDefault(Function(f) File.GetLastWriteTimeUtc(f) >= start), Nothing)
             If found IsNot Nothing AndAlso Tool("pdfinfo", found).Contains("Pages:") Then Return found
             Thread.Sleep(500)
         Loop While DateTime.Now < deadline
