@@ -6,10 +6,6 @@ Imports InsulinplanGenerator.My
 Public Class HelperTests
     Private Shared ReadOnly Weekdays As String() = {"So.", "Mo.", "Di.", "Mi.", "Do.", "Fr.", "Sa."}
 
-    Private Shared Function Lines(text As String) As String()
-        Return text.Replace(vbCrLf, vbLf).Split(CChar(vbLf))
-    End Function
-
     <Fact>
     Sub BotPlanHasFourteenRisingRowsAndTheClosingRule()
         Ui.Run(
@@ -30,7 +26,7 @@ Public Class HelperTests
                 bot.cboZiel.Text = "6"
                 bot.cboBasal.SelectedIndex = 0
                 bot.Button1.PerformClick()
-                Dim plan = Lines(bot.TextBox1.Text)
+                Dim plan = bot.TextBox1.Lines
                 Dim insulin = CStr(bot.cboBasal.Items(0))
                 Assert.Equal(New String(" "c, 40) & vbTab & insulin, plan(0))
                 Dim start = New Date(2027, 1, 4)
