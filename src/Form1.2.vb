@@ -179,6 +179,11 @@ Partial Public Class Form1
         cboBasal.Items.Add(lines(10))
         cboBasal.Items.Add(lines(11))
         cboBasal.Items.Add(lines(12))
+        ' Form2 lists the same basal entries, so it gets the new list as well.
+        Form2.cboBasal.Items.Clear()
+        For Each Eintrag As Object In cboBasal.Items
+            Form2.cboBasal.Items.Add(Eintrag)
+        Next
     End Sub
 
 
@@ -195,8 +200,13 @@ Partial Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Red = 2
         ' Each line sits in its own Try so that a file with fewer than 13 lines fills only the
-        ' entries it has. Lines past index 12 are never shown.
-        Dim lines1 As String() = File.ReadAllLines("C:\Users\Public\Documents\Normal.txt")
+        ' entries it has. Lines past index 12 are never shown. A file that cannot be read, as on a
+        ' first run, leaves its list empty and the rest of loading goes on.
+        Dim lines1 As String() = {}
+        Try
+            lines1 = File.ReadAllLines("C:\Users\Public\Documents\Normal.txt")
+        Catch
+        End Try
         Try
             cboNormal.Items.Add(lines1(0))
         Catch
@@ -249,7 +259,11 @@ Partial Public Class Form1
             cboNormal.Items.Add(lines1(12))
         Catch
         End Try
-        Dim lines As String() = File.ReadAllLines("C:\Users\Public\Documents\Basal.txt")
+        Dim lines As String() = {}
+        Try
+            lines = File.ReadAllLines("C:\Users\Public\Documents\Basal.txt")
+        Catch
+        End Try
         ' Both combo boxes get the same index inside one Try. With a short file, both Adds fail
         ' together, so this form and Form2 list the same basal entries.
         Try

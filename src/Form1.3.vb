@@ -11,13 +11,19 @@ Partial Public Class Form1
     ''' columns), 144 in all, so a change to the formula has to be made in every copy.
     ''' </summary>
     Public Sub InsulinBerechnung()
-        ' A statement that throws, such as a text that does not convert to a number, is skipped
-        ' and execution goes on with the next statement. No error reaches the caller, and a
-        ' skipped assignment leaves its cell with the text it had before. Dividing by a zero
-        ' factor does not throw, because the operands are Doubles; that case is handled by the
-        ' override passes at the end. Text-to-number conversions follow the current culture's
-        ' number format.
+        ' A statement that throws is skipped and execution goes on with the next statement. No
+        ' error reaches the caller, and a skipped assignment would leave its cell with the text
+        ' it had before, so a dose, factor or target that does not convert to a number is asked
+        ' for again before any cell is written. Dividing by a zero factor does not throw,
+        ' because the operands are Doubles; that case is handled by the override passes at the
+        ' end. Text-to-number conversions follow the current culture's number format.
         On Error Resume Next
+        If Not IsNumeric(txtIEf.Text) Or Not IsNumeric(txtIEm.Text) Or Not IsNumeric(txtIEa.Text) Or Not IsNumeric(txtIEs.Text) Or
+           Not IsNumeric(cboKFf.Text) Or Not IsNumeric(cboKFm.Text) Or Not IsNumeric(cboKFa.Text) Or Not IsNumeric(cboKFs.Text) Or
+           Not IsNumeric(cboZielMin.Text) Or Not IsNumeric(cboZielMax.Text) Then
+            MsgBox("Bitte geben Sie alle Insulindosen, Korrektur-Faktoren und Zielwerte als Zahlen ein!", MsgBoxStyle.Critical, "Bitte korrigieren!")
+            Exit Sub
+        End If
 
         '###################Einheit mmol/l######################
         If cboEinheit.Text = "mmol/l" Then
@@ -613,31 +619,30 @@ Partial Public Class Form1
                 ' Red 1 and factor 2: 45 / 2 / 18 = 1.25, so 6 - 1.25 = 4.75, which floors to 4.
                 txtf3.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                ' Here the +1 adds one mg/dl, not one mmol/l. At a value equal to the maximum with
-                ' factor 2, it adds 1/36, about 0.03, and Floor keeps the base. The mmol/l branch
-                ' adds a full 0.5 in the same case.
-                txtf3.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                ' The +18 is the mmol/l branch's +1 in mg/dl, so after the division by 18 a value
+                ' equal to the maximum adds 1 / factor in both units: 0.5 with factor 2.
+                txtf3.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm3.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm3.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm3.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm3.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta3.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta3.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta3.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta3.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts3.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts3.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts3.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts3.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             '    4 Uhr
             BZ = 70 ' mg/dl = 70
@@ -649,28 +654,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf4.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf4.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf4.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm4.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm4.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm4.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm4.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta4.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta4.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta4.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta4.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts4.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts4.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts4.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts4.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             '    5 Uhr
             BZ = 90 ' mg/dl = 90
@@ -679,28 +684,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf5.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf5.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf5.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm5.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm5.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm5.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm5.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta5.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta5.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta5.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta5.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts5.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts5.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts5.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts5.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             '    6 Uhr
             BZ = 110 ' mg/dl = 110
@@ -709,28 +714,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf6.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf6.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf6.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm6.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm6.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm6.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm6.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta6.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta6.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta6.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta6.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts6.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts6.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts6.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts6.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             '    7 Uhr
             BZ = 125 ' mg/dl = 125
@@ -739,28 +744,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf7.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf7.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf7.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm7.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm7.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm7.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm7.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta7.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta7.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta7.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta7.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts7.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts7.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts7.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts7.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             '    8 Uhr
             BZ = 145 ' mg/dl = 145
@@ -769,28 +774,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf8.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf8.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf8.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm8.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm8.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm8.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm8.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta8.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta8.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta8.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta8.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts8.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts8.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts8.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts8.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             '    9 Uhr
             BZ = 160 ' mg/dl = 160
@@ -799,28 +804,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf9.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf9.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf9.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm9.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm9.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm9.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm9.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta9.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta9.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta9.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta9.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts9.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts9.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts9.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts9.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             '    10 Uhr
             BZ = 180 ' mg/dl = 180
@@ -829,28 +834,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf10.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf10.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf10.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm10.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm10.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm10.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm10.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta10.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta10.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta10.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta10.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts10.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts10.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts10.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts10.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             '    11 Uhr
             BZ = 200 ' mg/dl = 200
@@ -859,28 +864,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf11.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf11.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf11.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm11.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm11.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm11.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm11.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta11.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta11.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta11.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta11.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts11.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts11.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts11.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts11.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             '    12 Uhr
             BZ = 215 ' mg/dl = 215
@@ -889,28 +894,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf12.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf12.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf12.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm12.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm12.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm12.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm12.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta12.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta12.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta12.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta12.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts12.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts12.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts12.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts12.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
 
             '   13 Uhr
@@ -920,28 +925,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf13.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf13.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf13.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm13.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm13.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm13.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm13.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta13.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta13.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta13.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta13.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts13.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts13.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts13.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts13.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
 
             ' 14 Uhr
@@ -951,28 +956,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf14.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf14.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf14.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm14.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm14.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm14.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm14.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta14.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta14.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta14.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta14.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts14.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts14.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts14.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts14.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
 
             '    15 Uhr
@@ -982,28 +987,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf15.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf15.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf15.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm15.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm15.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm15.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm15.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta15.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta15.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta15.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta15.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts15.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts15.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts15.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts15.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
 
             '    16 Uhr
@@ -1013,28 +1018,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf16.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf16.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf16.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm16.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm16.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm16.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm16.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta16.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta16.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta16.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta16.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts16.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts16.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts16.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts16.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             '    17 Uhr
             BZ = 305 ' mg/dl = 305
@@ -1043,28 +1048,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf17.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf17.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf17.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm17.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm17.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm17.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm17.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta17.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta17.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta17.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta17.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts17.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts17.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts17.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts17.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             '     18 Uhr
             BZ = 325 ' mg/dl = 325
@@ -1073,28 +1078,28 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf18.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf18.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf18.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm18.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm18.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm18.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm18.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta18.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta18.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta18.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta18.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts18.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts18.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts18.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts18.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
 
             ' 19 Uhr
@@ -1104,60 +1109,60 @@ Partial Public Class Form1
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf19.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf19.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf19.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm19.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm19.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm19.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm19.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta19.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta19.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta19.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta19.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts19.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts19.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts19.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts19.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
             ' 20 Uhr
             BZ = 360 ' mg/dl = 360
-            ' Top row, example with max 160, factor 2 and base 6: (360 + 1 - 160) / 2 / 18 = 201 /
-            ' 36 = 5.58, so 6 + 5.58 = 11.58, which floors to 11.
+            ' Top row, example with max 160, factor 2 and base 6: (360 + 18 - 160) / 2 / 18 = 218 /
+            ' 36 = 6.06, so 6 + 6.06 = 12.06, which floors to 12.
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtf20.Text = txtIEf.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtf20.Text = Math.Floor(txtIEf.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFf.Text / 18))
             Else
-                txtf20.Text = Math.Floor(txtIEf.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
+                txtf20.Text = Math.Floor(txtIEf.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFf.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txtm20.Text = txtIEm.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txtm20.Text = Math.Floor(txtIEm.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFm.Text / 18))
             Else
-                txtm20.Text = Math.Floor(txtIEm.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
+                txtm20.Text = Math.Floor(txtIEm.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFm.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txta20.Text = txtIEa.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txta20.Text = Math.Floor(txtIEa.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFa.Text / 18))
             Else
-                txta20.Text = Math.Floor(txtIEa.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
+                txta20.Text = Math.Floor(txtIEa.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFa.Text / 18))
             End If
             If ((BZ >= cboZielMin.Text) And (BZ < cboZielMax.Text)) Then
                 txts20.Text = txtIEs.Text
             ElseIf (BZ < cboZielMin.Text) Then
                 txts20.Text = Math.Floor(txtIEs.Text - ((cboZielMin.Text - BZ) * Red * 1 / cboKFs.Text / 18))
             Else
-                txts20.Text = Math.Floor(txtIEs.Text + ((BZ + 1 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
+                txts20.Text = Math.Floor(txtIEs.Text + ((BZ + 18 - cboZielMax.Text) * 1 / cboKFs.Text / 18))
             End If
 
         End If

@@ -65,10 +65,8 @@ Partial Public Class Form1
 
     Private Sub btnPlusf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlusf.Click
 
-        ' Red is changed before the checks, so it moves by one on every click, even when a message
-        ' box rejects the input and InsulinBerechnung is not called. It is a Double field and
-        ' starts at 0.
-        Red = Red + 1
+        ' Red moves by one only when the checks pass and InsulinBerechnung is called; a click that
+        ' a message box rejects leaves it as it was. It is a Double field and starts at 2.
         If Val(cboZielMax.Text) < Val(cboZielMin.Text) Then
             MsgBox("Bitte stellen Sie sicher, dass der obere Zielwert höher als der untere Zielwert ist", MsgBoxStyle.Critical, "Bitte korrigieren!")
 
@@ -80,6 +78,7 @@ Partial Public Class Form1
             If txtIEf.Text = "" Or txtIEm.Text = "" Or txtIEa.Text = "" Or txtIEs.Text = "" Then
                 MsgBox("Bitte geben Sie alle Standard-Insulindosen ein!", MsgBoxStyle.Critical, "Bitte korrigieren!")
             Else
+                Red = Red + 1
                 InsulinBerechnung()
             End If
         End If
@@ -88,8 +87,7 @@ Partial Public Class Form1
 
     Private Sub btnMinusf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinusf.Click
         ' This is the counterpart of btnPlusf_Click: the same checks, but Red moves down by one,
-        ' again before validation.
-        Red = Red - 1
+        ' again only when they pass.
 
         If Val(cboZielMax.Text) < Val(cboZielMin.Text) Then
             MsgBox("Bitte stellen Sie sicher, dass der obere Zielwert höher als der untere Zielwert ist", MsgBoxStyle.Critical, "Bitte korrigieren!")
@@ -99,6 +97,7 @@ Partial Public Class Form1
             If txtIEf.Text = "" Or txtIEm.Text = "" Or txtIEa.Text = "" Or txtIEs.Text = "" Then
                 MsgBox("Bitte geben Sie alle Standard-Insulindosen ein!", MsgBoxStyle.Critical, "Bitte korrigieren!")
             Else
+                Red = Red - 1
                 InsulinBerechnung()
             End If
         End If

@@ -47,7 +47,9 @@ Public Class Form2
     ''' stops do not apply here, so the dose column may line up differently on paper.
     ''' </summary>
     Private Sub PrintText(ByVal sender As Object, ByVal ev As Printing.PrintPageEventArgs)
-        ev.Graphics.DrawString(TextBox1.Text, New Font("Courier New", 12, FontStyle.Regular), Brushes.Black, 40, 80)
+        Using Schrift As New Font("Courier New", 12, FontStyle.Regular)
+            ev.Graphics.DrawString(TextBox1.Text, Schrift, Brushes.Black, 40, 80)
+        End Using
         ev.HasMorePages = False
     End Sub
 
@@ -67,10 +69,10 @@ Public Class Form2
     End Sub
 
     Private Sub InDieZwischenablageKopierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InDieZwischenablageKopierenToolStripMenuItem.Click
-        ' Clipboard.SetText rejects an empty string, so this throws while no plan has been
-        ' generated. By then the clipboard has already been cleared.
+        ' Clipboard.SetText rejects an empty string, so while no plan has been generated the
+        ' clipboard is only cleared.
         Clipboard.Clear()
-        Clipboard.SetText(TextBox1.Text)
+        If TextBox1.Text <> "" Then Clipboard.SetText(TextBox1.Text)
     End Sub
 
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -95,9 +97,13 @@ Public Class Form2
     ''' block, so changing the row count means changing every block.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Implicit conversion using the current culture. Text that is not a date throws
-        ' InvalidCastException, which nothing here catches. The same happens for empty or
-        ' non-numeric text in txtInsulin, cboAller and cboUm.
+        ' Implicit conversion using the current culture. Text that is not a date, or empty or
+        ' non-numeric text in txtInsulin, cboAller and cboUm, would throw InvalidCastException, so
+        ' it is asked for again instead.
+        If Not IsDate(txtBeginn.Text) Or Not IsNumeric(txtInsulin.Text) Or Not IsNumeric(cboAller.Text) Or Not IsNumeric(cboUm.Text) Then
+            MsgBox("Bitte geben Sie ein gültiges Datum und alle Werte ein!", MsgBoxStyle.Critical, "Bitte korrigieren!")
+            Exit Sub
+        End If
         Datum = txtBeginn.Text
         ' Two stops, in dialog units rather than pixels. The wParam of 2 must match the array
         ' length, because the control reads that many integers starting at tabstops(0).

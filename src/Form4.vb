@@ -10,9 +10,10 @@ Public Class Form4
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' If the entry is not a number, CDbl fails and the assignment is skipped, so txtInsulin
-        ' keeps its earlier value.
+        ' If the entry is not a number, CDbl fails and the assignment is skipped. txtInsulin is
+        ' emptied first, so it then shows no dose rather than the earlier one.
         On Error Resume Next
+        txtInsulin.Text = ""
         ' The mmol/l factors are the mg/dl factors times 18, so both units give the same dose: 7
         ' mmol/l × 3.6 = 25.2 IE, as does 126 mg/dl × 0.2.
         If chkMMOL.Checked = True Then
@@ -34,6 +35,11 @@ Public Class Form4
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+        ' Without a daily dose there is nothing to split.
+        If Not IsNumeric(txtInsulin.Text) Then
+            lblAufteilung.Text = ""
+            Exit Sub
+        End If
         If ListBox1.SelectedItem = "SIT" Then
             lblAufteilung.Text = Math.Round(CDbl(txtInsulin.Text) / 2) & " - " & Math.Round(CDbl(txtInsulin.Text) / 6) & " - " & Math.Round((CDbl(txtInsulin.Text) * 2) / 6)
         End If

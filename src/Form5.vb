@@ -4,6 +4,8 @@ Public Class Form5
 
         On Error Resume Next
         ' This sum runs only on a click on the "=" label. Button1 reads txtGesamt as it stands.
+        ' It is emptied first, so a sum that fails leaves no old total behind.
+        txtGesamt.Text = ""
         txtGesamt.Text = (Convert.ToDouble(txtBasal.Text) + Convert.ToDouble(txtEssen.Text))
 
     End Sub
@@ -31,7 +33,12 @@ Public Class Form5
         ' example, 4 mg Dexamethason gives 7.5 / 1 × 4 = 30 mg. With no drug or the blank entry
         ' chosen, the factor stays 0 and the quotient is infinite, which lands in the ≥ 80 branch.
         PrednisolonFaktor = 7.5 / PrednisolonFaktor
+        ' A dose that is not a number writes nothing.
+        If Not IsNumeric(txtKortMenge.Text) Then Exit Sub
         KortisonMenge = PrednisolonFaktor * Convert.ToDouble(txtKortMenge.Text)
+
+        ' The bands from 5 up to 80 need the total insulin; without it they write nothing.
+        If KortisonMenge >= 5 And KortisonMenge < 80 And Not IsNumeric(txtGesamt.Text) Then Exit Sub
 
         If KortisonMenge < 5 Then
             s1 = s1 & "Für so geringe Prednisolon-Dosen" & vbNewLine
@@ -93,14 +100,17 @@ Public Class Form5
 
     'Menüpunkt: In die Zwischenablage kopieren
     Private Sub InDieZwischenablageKopierenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InDieZwischenablageKopierenToolStripMenuItem.Click
+        ' SetText rejects an empty string, so with no result the clipboard is only cleared.
         Clipboard.Clear()
-        Clipboard.SetText(TextBox1.Text)
+        If TextBox1.Text <> "" Then Clipboard.SetText(TextBox1.Text)
     End Sub
 
     'Menüpunkt: Drucken
     Private Sub PrintText(ByVal sender As System.Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
         ' All text goes onto one page, and HasMorePages = False ends the job after it.
-        ev.Graphics.DrawString(TextBox1.Text, New Font("Courier New", 12, FontStyle.Regular), Brushes.Black, 40, 80)
+        Using Schrift As New Font("Courier New", 12, FontStyle.Regular)
+            ev.Graphics.DrawString(TextBox1.Text, Schrift, Brushes.Black, 40, 80)
+        End Using
         ev.HasMorePages = False
     End Sub
 

@@ -36,6 +36,23 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub StartWithoutThePrandialListStillLoadsTheBasalList()
+        Dim path = Documents & "Normal.txt"
+        Dim before = File.ReadAllBytes(path)
+        File.Delete(path.Replace("\", "/")) ' MONO_IOMAP leaves Delete's path as it is
+        Try
+            Ui.Run(
+                Sub()
+                    Dim main = Ui.StartForm1()
+                    Assert.Empty(main.cboNormal.Items)
+                    Assert.Equal(File.ReadAllLines(Documents & "Basal.txt"), MyProject.Forms.Form2.cboBasal.Items.Cast(Of String)())
+                End Sub)
+        Finally
+            File.WriteAllBytes(path, before)
+        End Try
+    End Sub
+
+    <Fact>
     Sub UnitSwitchChangesLabelsAndTargetsBothWays()
         Ui.Run(
             Sub()
@@ -165,8 +182,9 @@ Public Class Form1Tests
                 main.cboEinheit.SelectedItem = "mg/dl"
                 Doses(main, "6", "6", "6", "6")
                 main.btnBerechnen.PerformClick()
-                ' Target 90 to 125: 6 - (90 - 55) * 2 / 18 = 2,1; 6 + (360 + 1 - 125) / 18 = 19,1.
-                Assert.Equal({"2", "3", "6", "6", "6", "7", "19"}, Column(main, "f", 3, 4, 5, 6, 7, 8, 20))
+                ' Target 90 to 125: 6 - (90 - 55) * 2 / 18 = 2,1; 6 + (360 + 18 - 125) / 18 = 20,1.
+                ' At the upper target one step is added, as in mmol/l.
+                Assert.Equal({"2", "3", "6", "6", "7", "8", "20"}, Column(main, "f", 3, 4, 5, 6, 7, 8, 20))
             End Sub)
     End Sub
 
@@ -189,6 +207,11 @@ Public Class Form1Tests
                 For Each button In buttons
                     Assert.Equal("Bitte korrigieren!", Ui.CloseMessageBox(Sub() button.PerformClick()))
                 Next
+                main.txtIEa.Text = "5"
+                main.cboKFf.Text = ""
+                For Each button In buttons
+                    Assert.Equal("Bitte korrigieren!", Ui.CloseMessageBox(Sub() button.PerformClick()))
+                Next
                 Assert.All(Column(main, "f", Rows), Sub(cell) Assert.Equal("", cell))
             End Sub)
     End Sub
@@ -201,6 +224,10 @@ Public Class Form1Tests
                 Doses(main, "6", "4", "5", "2")
                 main.btnBerechnen.PerformClick()
                 Assert.Equal({"2", "4"}, Column(main, "f", 3, 4))
+                ' A click refused for an empty dose does not move Red.
+                main.txtIEa.Text = ""
+                Assert.Equal("Bitte korrigieren!", Ui.CloseMessageBox(Sub() main.btnPlusf.PerformClick()))
+                main.txtIEa.Text = "5"
                 main.btnPlusf.PerformClick()
                 Assert.Equal({"0", "3"}, Column(main, "f", 3, 4))
                 main.btnMinusf.PerformClick()

@@ -46,6 +46,25 @@ Public Class HelperTests
     End Sub
 
     <Fact>
+    Sub BotPlanAsksForMissingInputAndCopiesNoEmptyPlan()
+        Ui.Run(
+            Sub()
+                Dim bot = MyProject.Forms.Form2
+                bot.Show()
+                Clipboard.SetText("alt")
+                bot.InDieZwischenablageKopierenToolStripMenuItem.PerformClick()
+                Assert.False(Clipboard.ContainsText())
+                bot.txtInsulin.Text = "10"
+                bot.txtBeginn.Text = "kein Datum"
+                Assert.Equal("Bitte korrigieren!", Ui.CloseMessageBox(Sub() bot.Button1.PerformClick()))
+                bot.txtBeginn.Text = "04.01.2027"
+                bot.cboAller.Text = ""
+                Assert.Equal("Bitte korrigieren!", Ui.CloseMessageBox(Sub() bot.Button1.PerformClick()))
+                Assert.Equal("", bot.TextBox1.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub DoseEstimateUsesFourFactorsAndThreeSplits()
         Ui.Run(
             Sub()
@@ -69,6 +88,12 @@ Public Class HelperTests
                     calc.ListBox1.SelectedItem = choice(0)
                     Assert.Equal(choice(1), calc.lblAufteilung.Text)
                 Next
+                ' A fasting BZ that is not a number gives no dose and no split.
+                calc.txtNüBZ.Text = "zehn"
+                calc.Button1.PerformClick()
+                Assert.Equal("", calc.txtInsulin.Text)
+                calc.ListBox1.SelectedItem = "SIT"
+                Assert.Equal("", calc.lblAufteilung.Text)
                 calc.ZurückToolStripMenuItem.PerformClick()
                 Assert.False(calc.Visible)
                 Assert.True(main.Visible)
@@ -107,6 +132,26 @@ Public Class HelperTests
                 steroid.ZurückToolStripMenuItem.PerformClick()
                 Assert.False(steroid.Visible)
                 Assert.True(main.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub CortisoneWithoutNumbersWritesNoDoses()
+        Ui.Run(
+            Sub()
+                Dim steroid = MyProject.Forms.Form5
+                steroid.Show()
+                steroid.InDieZwischenablageKopierenToolStripMenuItem.PerformClick()
+                steroid.txtGesamt.Text = "40"
+                steroid.txtBasal.Text = "24,5"
+                steroid.txtEssen.Text = "viel"
+                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(steroid.Label4, {EventArgs.Empty})
+                Assert.Equal("", steroid.txtGesamt.Text)
+                Assert.Equal("", Cortisone(steroid, "Prednisolon", 20))
+                steroid.txtGesamt.Text = "40"
+                steroid.txtKortMenge.Text = ""
+                steroid.Button1.PerformClick()
+                Assert.Equal("", steroid.TextBox1.Text)
             End Sub)
     End Sub
 
