@@ -108,6 +108,11 @@ Public Class HelperTests
         Return steroid.TextBox1.Text
     End Function
 
+    ''' <summary>A click on the "=" label, which has no PerformClick.</summary>
+    Private Shared Sub Sum(steroid As Form5)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(steroid.Label4, {EventArgs.Empty})
+    End Sub
+
     Private Shared Function Portions(text As String) As Double()
         Return Regex.Matches(text, "nach Injektion:\s+(\S+) IE").Cast(Of Match)().Select(Function(m) CDbl(m.Groups(1).Value)).ToArray()
     End Function
@@ -122,7 +127,7 @@ Public Class HelperTests
                 Assert.True(steroid.Visible)
                 steroid.txtBasal.Text = "24,5"
                 steroid.txtEssen.Text = "15,5"
-                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(steroid.Label4, {EventArgs.Empty})
+                Sum(steroid)
                 Assert.Equal("40", steroid.txtGesamt.Text)
                 Dim result = Cortisone(steroid, "Prednisolon", 20)
                 Assert.StartsWith("20 % von 40 IE Gesamt-Insulin auf 2 Portionen verteilt:", result)
@@ -145,7 +150,7 @@ Public Class HelperTests
                 steroid.txtGesamt.Text = "40"
                 steroid.txtBasal.Text = "24,5"
                 steroid.txtEssen.Text = "viel"
-                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(steroid.Label4, {EventArgs.Empty})
+                Sum(steroid)
                 Assert.Equal("", steroid.txtGesamt.Text)
                 Assert.Equal("", Cortisone(steroid, "Prednisolon", 20))
                 steroid.txtGesamt.Text = "40"
