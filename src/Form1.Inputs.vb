@@ -125,9 +125,9 @@ Partial Public Class Form1
 
     Private Sub btnSaveNormal_Click(sender As Object, e As EventArgs) Handles btnSaveNormal.Click
         GroupBox1.Visible = False
-        Dim Page As New StreamWriter("C:\Users\Public\Documents\Normal.txt")
-        Page.WriteLine(txtNormal.Text)
-        Page.Close()
+        Dim writer As New StreamWriter("C:\Users\Public\Documents\Normal.txt")
+        writer.WriteLine(txtNormal.Text)
+        writer.Close()
 
         ' The write above runs before On Error Resume Next, so a failed write still raises. Below
         ' it, each missing line index is skipped, and the list ends up with at most 13 entries.
@@ -154,9 +154,9 @@ Partial Public Class Form1
 
     Private Sub btnSaveBasal_Click(sender As Object, e As EventArgs) Handles btnSaveBasal.Click
         GroupBox2.Visible = False
-        Dim Page As New StreamWriter("C:\Users\Public\Documents\Basal.txt")
-        Page.WriteLine(txtBasal.Text)
-        Page.Close()
+        Dim writer As New StreamWriter("C:\Users\Public\Documents\Basal.txt")
+        writer.WriteLine(txtBasal.Text)
+        writer.Close()
 
         ' The write above runs before On Error Resume Next, so a failed write still raises. Below
         ' it, each missing line index is skipped, and the list ends up with at most 13 entries.
@@ -202,133 +202,133 @@ Partial Public Class Form1
         ' Each line sits in its own Try so that a file with fewer than 13 lines fills only the
         ' entries it has. Lines past index 12 are never shown. A file that cannot be read, as on a
         ' first run, leaves its list empty and the rest of loading goes on.
-        Dim lines1 As String() = {}
+        Dim normalLines As String() = {}
         Try
-            lines1 = File.ReadAllLines("C:\Users\Public\Documents\Normal.txt")
+            normalLines = File.ReadAllLines("C:\Users\Public\Documents\Normal.txt")
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(0))
+            cboNormal.Items.Add(normalLines(0))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(1))
+            cboNormal.Items.Add(normalLines(1))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(2))
+            cboNormal.Items.Add(normalLines(2))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(3))
+            cboNormal.Items.Add(normalLines(3))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(4))
+            cboNormal.Items.Add(normalLines(4))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(5))
+            cboNormal.Items.Add(normalLines(5))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(6))
+            cboNormal.Items.Add(normalLines(6))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(7))
+            cboNormal.Items.Add(normalLines(7))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(8))
+            cboNormal.Items.Add(normalLines(8))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(9))
+            cboNormal.Items.Add(normalLines(9))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(10))
+            cboNormal.Items.Add(normalLines(10))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(11))
+            cboNormal.Items.Add(normalLines(11))
         Catch
         End Try
         Try
-            cboNormal.Items.Add(lines1(12))
+            cboNormal.Items.Add(normalLines(12))
         Catch
         End Try
-        Dim lines As String() = {}
+        Dim basalLines As String() = {}
         Try
-            lines = File.ReadAllLines("C:\Users\Public\Documents\Basal.txt")
+            basalLines = File.ReadAllLines("C:\Users\Public\Documents\Basal.txt")
         Catch
         End Try
         ' Both combo boxes get the same index inside one Try. With a short file, both Adds fail
         ' together, so this form and Form2 list the same basal entries.
         Try
-            cboBasal.Items.Add(lines(0))
-            Form2.cboBasal.Items.Add(lines(0))
+            cboBasal.Items.Add(basalLines(0))
+            Form2.cboBasal.Items.Add(basalLines(0))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(1))
-            Form2.cboBasal.Items.Add(lines(1))
+            cboBasal.Items.Add(basalLines(1))
+            Form2.cboBasal.Items.Add(basalLines(1))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(2))
-            Form2.cboBasal.Items.Add(lines(2))
+            cboBasal.Items.Add(basalLines(2))
+            Form2.cboBasal.Items.Add(basalLines(2))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(3))
-            Form2.cboBasal.Items.Add(lines(3))
+            cboBasal.Items.Add(basalLines(3))
+            Form2.cboBasal.Items.Add(basalLines(3))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(4))
-            Form2.cboBasal.Items.Add(lines(4))
+            cboBasal.Items.Add(basalLines(4))
+            Form2.cboBasal.Items.Add(basalLines(4))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(5))
-            Form2.cboBasal.Items.Add(lines(5))
+            cboBasal.Items.Add(basalLines(5))
+            Form2.cboBasal.Items.Add(basalLines(5))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(6))
-            Form2.cboBasal.Items.Add(lines(6))
+            cboBasal.Items.Add(basalLines(6))
+            Form2.cboBasal.Items.Add(basalLines(6))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(7))
-            Form2.cboBasal.Items.Add(lines(7))
+            cboBasal.Items.Add(basalLines(7))
+            Form2.cboBasal.Items.Add(basalLines(7))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(8))
-            Form2.cboBasal.Items.Add(lines(8))
+            cboBasal.Items.Add(basalLines(8))
+            Form2.cboBasal.Items.Add(basalLines(8))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(9))
-            Form2.cboBasal.Items.Add(lines(9))
+            cboBasal.Items.Add(basalLines(9))
+            Form2.cboBasal.Items.Add(basalLines(9))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(10))
-            Form2.cboBasal.Items.Add(lines(10))
+            cboBasal.Items.Add(basalLines(10))
+            Form2.cboBasal.Items.Add(basalLines(10))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(11))
-            Form2.cboBasal.Items.Add(lines(11))
+            cboBasal.Items.Add(basalLines(11))
+            Form2.cboBasal.Items.Add(basalLines(11))
         Catch
         End Try
         Try
-            cboBasal.Items.Add(lines(12))
-            Form2.cboBasal.Items.Add(lines(12))
+            cboBasal.Items.Add(basalLines(12))
+            Form2.cboBasal.Items.Add(basalLines(12))
         Catch
         End Try
     End Sub

@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Wird vom Windows Form-Designer benötigt.
-
     Private Sub cboZielMin_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboZielMin.SelectedIndexChanged
         ' Val compares the two targets as numbers, as btnBerechnen_Click does. It only runs when
         ' the unit is mmol/l. When the lower target passes the upper one, the upper target is
@@ -22,14 +20,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnErstellen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnErstellen.Click
-        Dim myArray(1) As Integer
+        Dim tabstops(1) As Integer
         Dim txt As String
-        myArray(0) = 158 ' setzt die erste Tabulatorposition der Textbox
-        myArray(1) = 216 ' setzt die zweite Tabulatorposition der Textbox
+        tabstops(0) = 158 ' setzt die erste Tabulatorposition der Textbox
+        tabstops(1) = 216 ' setzt die zweite Tabulatorposition der Textbox
         ' The second argument, 2, is the number of tab stops, so the array must hold at least two
-        ' entries starting at myArray(0). The positions are in dialog units, and they are set
+        ' entries starting at tabstops(0). The positions are in dialog units, and they are set
         ' before the text is filled in.
-        SendMessage(Form2.TextBox1.Handle, EM_SETTABSTOPS, 2, myArray(0))
+        SendMessage(Form2.TextBox1.Handle, EM_SETTABSTOPS, 2, tabstops(0))
         txt = ""
         Form2.TextBox1.Text = ""
         txt = txt & txtf3.Text & vbTab & txtm3.Text & vbTab & txta3.Text & vbTab & txts3.Text & vbNewLine

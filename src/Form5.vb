@@ -14,8 +14,8 @@ Public Class Form5
 
         Dim PrednisolonFaktor As Single
         Dim KortisonMenge As Single
-        Dim s1 As String
-        s1 = ""
+        Dim text As String
+        text = ""
         TextBox1.Text = ""
         On Error Resume Next
         If lstPrednisolon.SelectedItem = "Kortisol" Then PrednisolonFaktor = 30
@@ -41,53 +41,53 @@ Public Class Form5
         If KortisonMenge >= 5 And KortisonMenge < 80 And Not IsNumeric(txtGesamt.Text) Then Exit Sub
 
         If KortisonMenge < 5 Then
-            s1 = s1 & "Für so geringe Prednisolon-Dosen" & vbNewLine
-            s1 = s1 & "ist keine Insulin-Dosisanpassung erforderlich." & vbNewLine
+            text = text & "Für so geringe Prednisolon-Dosen" & vbNewLine
+            text = text & "ist keine Insulin-Dosisanpassung erforderlich." & vbNewLine
         End If
 
         ' Lower bounds are inclusive and upper bounds exclusive, so any finite dose matches
         ' exactly one band.
         If KortisonMenge >= 5 And KortisonMenge < 15 Then
-            s1 = s1 & "10 % von " & txtGesamt.Text & " IE Gesamt-Insulin einmalig:" & vbNewLine & vbNewLine
-            s1 = s1 & "  4 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.1) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "10 % von " & txtGesamt.Text & " IE Gesamt-Insulin einmalig:" & vbNewLine & vbNewLine
+            text = text & "  4 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.1) & " IE Kurzzeit-Insulin" & vbNewLine
         End If
 
         If KortisonMenge >= 15 And KortisonMenge < 30 Then
-            s1 = s1 & "20 % von " & txtGesamt.Text & " IE Gesamt-Insulin auf 2 Portionen verteilt:" & vbNewLine & vbNewLine
+            text = text & "20 % von " & txtGesamt.Text & " IE Gesamt-Insulin auf 2 Portionen verteilt:" & vbNewLine & vbNewLine
             ' The portions add up to the band's share: 0.6 + 0.4 here, and 0.6 + 0.25 + 0.15
             ' below. For example, 40 IE total at 20 % gives 4.8 IE and then 3.2 IE.
-            s1 = s1 & "  3 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.2 * 0.6) & " IE Kurzzeit-Insulin" & vbNewLine
-            s1 = s1 & "  6 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.2 * 0.4) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "  3 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.2 * 0.6) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "  6 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.2 * 0.4) & " IE Kurzzeit-Insulin" & vbNewLine
         End If
 
         If KortisonMenge >= 30 And KortisonMenge < 40 Then
-            s1 = s1 & "30 % von " & txtGesamt.Text & " IE Gesamt-Insulin auf 3 Portionen verteilt:" & vbNewLine & vbNewLine
-            s1 = s1 & "  3 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.3 * 0.6) & " IE Kurzzeit-Insulin" & vbNewLine
-            s1 = s1 & "  6 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.3 * 0.25) & " IE Kurzzeit-Insulin" & vbNewLine
-            s1 = s1 & "  9 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.3 * 0.15) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "30 % von " & txtGesamt.Text & " IE Gesamt-Insulin auf 3 Portionen verteilt:" & vbNewLine & vbNewLine
+            text = text & "  3 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.3 * 0.6) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "  6 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.3 * 0.25) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "  9 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.3 * 0.15) & " IE Kurzzeit-Insulin" & vbNewLine
         End If
 
         If KortisonMenge >= 40 And KortisonMenge < 60 Then
-            s1 = s1 & "40 % von " & txtGesamt.Text & " IE Gesamt-Insulin auf 3 Portionen verteilt:" & vbNewLine & vbNewLine
-            s1 = s1 & "  3 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.4 * 0.6) & " IE Kurzzeit-Insulin" & vbNewLine
-            s1 = s1 & "  6 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.4 * 0.25) & " IE Kurzzeit-Insulin" & vbNewLine
-            s1 = s1 & "  9 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.4 * 0.15) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "40 % von " & txtGesamt.Text & " IE Gesamt-Insulin auf 3 Portionen verteilt:" & vbNewLine & vbNewLine
+            text = text & "  3 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.4 * 0.6) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "  6 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.4 * 0.25) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "  9 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.4 * 0.15) & " IE Kurzzeit-Insulin" & vbNewLine
         End If
 
         If KortisonMenge >= 60 And KortisonMenge < 80 Then
-            s1 = s1 & "50 % von " & txtGesamt.Text & " IE Gesamt-Insulin auf 3 Portionen verteilt:" & vbNewLine & vbNewLine
-            s1 = s1 & "  3 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.5 * 0.6) & " IE Kurzzeit-Insulin" & vbNewLine
-            s1 = s1 & "  6 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.5 * 0.25) & " IE Kurzzeit-Insulin" & vbNewLine
-            s1 = s1 & "  9 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.5 * 0.15) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "50 % von " & txtGesamt.Text & " IE Gesamt-Insulin auf 3 Portionen verteilt:" & vbNewLine & vbNewLine
+            text = text & "  3 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.5 * 0.6) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "  6 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.5 * 0.25) & " IE Kurzzeit-Insulin" & vbNewLine
+            text = text & "  9 Stunden nach Injektion:  " & (Convert.ToDouble(txtGesamt.Text) * 0.5 * 0.15) & " IE Kurzzeit-Insulin" & vbNewLine
         End If
 
         If KortisonMenge >= 80 Then
-            s1 = s1 & "Die Cortison-Dosis scheint sehr hoch zu sein." & vbNewLine & vbNewLine
-            s1 = s1 & "  Für diese Cortison-Dosierungen lässt sich mit diesem Schema" & vbNewLine
-            s1 = s1 & "  keine Insulin-Dosis berechnen." & vbNewLine
+            text = text & "Die Cortison-Dosis scheint sehr hoch zu sein." & vbNewLine & vbNewLine
+            text = text & "  Für diese Cortison-Dosierungen lässt sich mit diesem Schema" & vbNewLine
+            text = text & "  keine Insulin-Dosis berechnen." & vbNewLine
         End If
 
-        TextBox1.Text = TextBox1.Text & s1
+        TextBox1.Text = TextBox1.Text & text
         ' Puts the caret at the start so the top of the result is visible.
         TextBox1.Select(0, 0)
 
