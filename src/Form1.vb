@@ -11,9 +11,9 @@ Partial Public Class Form1
     Private Const EM_SETTABSTOPS As Int32 = &HCB
     ''' <summary>
     ''' The ANSI SendMessageA entry point is bound with lParam passed ByRef As Int32, so Windows
-    ''' receives the address of one integer. With EM_SETTABSTOPS, wParam must therefore be 1 (one
-    ''' stop) or 0 (reset to the default stops). More stops would need an array, which this
-    ''' signature cannot pass.
+    ''' receives the address of the integer given. Passing the first element of an array lets
+    ''' btnErstellen_Click hand over several tab stops, and the control reads wParam entries
+    ''' starting from that address.
     ''' </summary>
     Private Declare Function SendMessage Lib "user32" Alias _
     "SendMessageA" (ByVal hwnd As IntPtr, ByVal wMsg As Int32, ByVal _
